@@ -1,0 +1,220 @@
+Imports vb = Microsoft.VisualBasic
+Imports Microsoft.DirectX
+Imports Microsoft.DirectX.Direct3D
+Imports System.Security.Cryptography
+Imports System.Drawing.Imaging
+
+Partial Public Class frmStart
+    Inherits System.Windows.Forms.Form
+
+#Region "Vom Windows Form-Designer generierter Code"
+    Private WithEvents scroll As System.Windows.Forms.HScrollBar
+#End Region
+
+#Region "Global Initialization"
+
+    ''' <summary>
+    ''' Lets the user pick the game folder and stores it as LFS_PATH in the Global section.
+    ''' </summary>
+    Private Sub cmdSelectLFSDir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSelectLFSDir.Click
+
+        Dim IniFile As IniReader
+
+        Folder1.ShowDialog()
+        txtLFSDir.Text = Folder1.SelectedPath.ToString
+        ' Configurator.ini is found in the program's own directory, not the current working
+        ' directory; Form1_Load reads the same file.
+        IniFile = New IniReader(My.Application.Info.DirectoryPath & "\Configurator.ini")
+
+        ' An empty path is not written, so the LFS_PATH already stored is kept.
+        If txtLFSDir.Text <> "" Then
+            IniFile.Write("Global", "LFS_PATH", txtLFSDir.Text)
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Fills the car, direction and speed-unit lists, then loads the game folder from
+    ''' Configurator.ini and asks for one if none is stored. The five direction lists hold the same
+    ''' nine entries in the same order.
+    ''' </summary>
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim IniFile As IniReader
+
+        ' These names are the keys of the Select Case in cmbCar_SelectedIndexChanged, so renaming
+        ' one here needs the same change there.
+        cmbCar.Items.Add("XF GTI")
+        cmbCar.Items.Add("XR GT")
+        cmbCar.Items.Add("XR GT Turbo")
+        cmbCar.Items.Add("RB4 GT")
+        cmbCar.Items.Add("FXO Turbo")
+        cmbCar.Items.Add("LX4")
+        cmbCar.Items.Add("LX6")
+        cmbCar.Items.Add("MRT5")
+        cmbCar.Items.Add("UF 1000")
+        cmbCar.Items.Add("Raceabout")
+        cmbCar.Items.Add("FZ50")
+        cmbCar.Items.Add("UF GTR")
+        cmbCar.Items.Add("XF GTR")
+        cmbCar.Items.Add("XR GTR")
+        cmbCar.Items.Add("FXO GTR")
+        cmbCar.Items.Add("FZ50 GTR")
+        cmbCar.Items.Add("Formula XR")
+        cmbCar.Items.Add("Formula V8")
+        cmbCar.Items.Add("BMW Sauber")
+
+        'Speed Directions
+        cmbSPEED_DIRECTION.Items.Add("Left")
+        cmbSPEED_DIRECTION.Items.Add("Right")
+        cmbSPEED_DIRECTION.Items.Add("Digital")
+        cmbSPEED_DIRECTION.Items.Add("Digital & Left")
+        cmbSPEED_DIRECTION.Items.Add("Digital & Right")
+        cmbSPEED_DIRECTION.Items.Add("Width Left")
+        cmbSPEED_DIRECTION.Items.Add("Width Right")
+        cmbSPEED_DIRECTION.Items.Add("Height Up")
+        cmbSPEED_DIRECTION.Items.Add("Height Down")
+
+        'RPM Directions
+        cmbRPM_DIRECTION.Items.Add("Left")
+        cmbRPM_DIRECTION.Items.Add("Right")
+        cmbRPM_DIRECTION.Items.Add("Digital")
+        cmbRPM_DIRECTION.Items.Add("Digital & Left")
+        cmbRPM_DIRECTION.Items.Add("Digital & Right")
+        cmbRPM_DIRECTION.Items.Add("Width Left")
+        cmbRPM_DIRECTION.Items.Add("Width Right")
+        cmbRPM_DIRECTION.Items.Add("Height Up")
+        cmbRPM_DIRECTION.Items.Add("Height Down")
+
+        'Gear Directions
+        cmbGEAR_DIRECTION.Items.Add("Left")
+        cmbGEAR_DIRECTION.Items.Add("Right")
+        cmbGEAR_DIRECTION.Items.Add("Digital")
+        cmbGEAR_DIRECTION.Items.Add("Digital & Left")
+        cmbGEAR_DIRECTION.Items.Add("Digital & Right")
+        cmbGEAR_DIRECTION.Items.Add("Width Left")
+        cmbGEAR_DIRECTION.Items.Add("Width Right")
+        cmbGEAR_DIRECTION.Items.Add("Height Up")
+        cmbGEAR_DIRECTION.Items.Add("Height Down")
+
+        'Fuel Directions
+        cmbFUEL_DIRECTION.Items.Add("Left")
+        cmbFUEL_DIRECTION.Items.Add("Right")
+        cmbFUEL_DIRECTION.Items.Add("Digital")
+        cmbFUEL_DIRECTION.Items.Add("Digital & Left")
+        cmbFUEL_DIRECTION.Items.Add("Digital & Right")
+        cmbFUEL_DIRECTION.Items.Add("Width Left")
+        cmbFUEL_DIRECTION.Items.Add("Width Right")
+        cmbFUEL_DIRECTION.Items.Add("Height Up")
+        cmbFUEL_DIRECTION.Items.Add("Height Down")
+
+        'Turbo Directions
+        cmbTURBO_DIRECTION.Items.Add("Left")
+        cmbTURBO_DIRECTION.Items.Add("Right")
+        cmbTURBO_DIRECTION.Items.Add("Digital")
+        cmbTURBO_DIRECTION.Items.Add("Digital & Left")
+        cmbTURBO_DIRECTION.Items.Add("Digital & Right")
+        cmbTURBO_DIRECTION.Items.Add("Width Left")
+        cmbTURBO_DIRECTION.Items.Add("Width Right")
+        cmbTURBO_DIRECTION.Items.Add("Height Up")
+        cmbTURBO_DIRECTION.Items.Add("Height Down")
+
+        'Speed Typ
+        cmbSPEED_TYP.Items.Add("mph")
+        cmbSPEED_TYP.Items.Add("km/h")
+
+        IniFile = New IniReader(My.Application.Info.DirectoryPath & "\Configurator.ini")
+        ' With the default "", a start with no LFS_PATH stored falls through to the folder prompt
+        ' below.
+        txtLFSDir.Text = IniFile.ReadString("Global", "LFS_PATH", "")
+        ' If the prompt gives an empty path, nothing is written, so the prompt appears again at
+        ' the next start.
+        If txtLFSDir.Text = "" Then
+            Folder1.ShowDialog()
+            txtLFSDir.Text = Folder1.SelectedPath.ToString
+            If txtLFSDir.Text <> "" Then
+                IniFile.Write("Global", "LFS_PATH", txtLFSDir.Text)
+            End If
+        End If
+
+
+    End Sub
+
+    ''' <summary>
+    ''' Shows the picture of the chosen car and selects its gauge folder, then calls INILesen.
+    ''' </summary>
+    Private Sub cmbCar_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbCar.SelectedIndexChanged
+        ' The match is on the displayed text, so each Case label must equal the string added to
+        ' cmbCar in Form1_Load exactly. A name with no matching Case leaves PictureBox1 and
+        ' GaugesFolder as they were, and INILesen still runs.
+        Select Case cmbCar.Text
+            Case "XF GTI"
+                ' Load throws if the image file is missing from the Grafik folder under the
+                ' program directory.
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_xf_gti.gif")
+                ' Each folder name is "Gauges" plus a three-character car code; for example, "XR
+                ' GT Turbo" gives "GaugesXRT".
+                GaugesFolder = "GaugesXFG"
+            Case "XR GT"
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_xr_gt.gif")
+                GaugesFolder = "GaugesXRG"
+            Case "XR GT Turbo"
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_xr_gt_turbo.gif")
+                GaugesFolder = "GaugesXRT"
+            Case "RB4 GT"
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_rb4_gt.gif")
+                GaugesFolder = "GaugesRB4"
+            Case "FXO Turbo"
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_fxo_turbo.gif")
+                GaugesFolder = "GaugesFXO"
+            Case "LX4"
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_lx4.gif")
+                GaugesFolder = "GaugesLX4"
+            Case "LX6"
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_lx6.gif")
+                GaugesFolder = "GaugesLX6"
+            Case "MRT5"
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_mrt5.gif")
+                GaugesFolder = "GaugesMRT"
+            Case "UF 1000"
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_uf1000.gif")
+                GaugesFolder = "GaugesUF1"
+            Case "Raceabout"
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_raceabout.gif")
+                GaugesFolder = "GaugesRAC"
+            Case "FZ50"
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_fz50.gif")
+                GaugesFolder = "GaugesFZ5"
+            Case "UF GTR"
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_uf_gtr.gif")
+                GaugesFolder = "GaugesUFR"
+            Case "XF GTR"
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_xf_gtr.gif")
+                GaugesFolder = "GaugesXFR"
+            Case "XR GTR"
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_xr_gtr.gif")
+                GaugesFolder = "GaugesXRR"
+            Case "FXO GTR"
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_fxo_gtr.gif")
+                GaugesFolder = "GaugesFXR"
+            Case "FZ50 GTR"
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_fz50_gtr.gif")
+                GaugesFolder = "GaugesFZR"
+            Case "Formula XR"
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_f_xr.gif")
+                GaugesFolder = "GaugesFOX"
+            Case "Formula V8"
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_f_v8.gif")
+                GaugesFolder = "GaugesFO8"
+            Case "BMW Sauber"
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_bf1.gif")
+                GaugesFolder = "GaugesBF1"
+        End Select
+
+        ' This runs after GaugesFolder has been assigned for the chosen car, and also when no Case
+        ' matched.
+        INILesen()
+    End Sub
+
+#End Region
+
+End Class

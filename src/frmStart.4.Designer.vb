@@ -1,0 +1,56 @@
+Partial Class frmStart
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtTURBO_MIN_VALUE As System.Windows.Forms.TextBox
+    Friend WithEvents txtTURBO_POS_X As System.Windows.Forms.TextBox
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents txtTURBO_POS_Y As System.Windows.Forms.TextBox
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents txtTURBO_WIDTH As System.Windows.Forms.TextBox
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents txtTURBO_HEIGHT As System.Windows.Forms.TextBox
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents Group_FUELWARNLIGHT As System.Windows.Forms.GroupBox
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents txtFUELWARN_VALUE As System.Windows.Forms.TextBox
+    Friend WithEvents txtFUELWARN_POS_X As System.Windows.Forms.TextBox
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents txtFUELWARN_POS_Y As System.Windows.Forms.TextBox
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents txtFUELWARN_WIDTH As System.Windows.Forms.TextBox
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents txtFUELWARN_HEIGHT As System.Windows.Forms.TextBox
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Group_SHIFTLIGHT As System.Windows.Forms.GroupBox
+    Friend WithEvents txtSHIFTLIGHT_POX_X As System.Windows.Forms.TextBox
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents txtSHIFTLIGHT_POS_Y As System.Windows.Forms.TextBox
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents txtSHIFTLIGHT_WIDTH As System.Windows.Forms.TextBox
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents txtSHIFTLIGHT_HEIGHT As System.Windows.Forms.TextBox
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Group_TRACTIONLIGHT As System.Windows.Forms.GroupBox
+    Friend WithEvents txtTRACTIONLIGHT_POS_X As System.Windows.Forms.TextBox
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents txtTRACTIONLIGHT_POS_Y As System.Windows.Forms.TextBox
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents txtTRACTIONLIGHT_WIDTH As System.Windows.Forms.TextBox
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents txtTRACTIONLIGHT_HEIGHT As System.Windows.Forms.TextBox
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Group_PITLIGHT As System.Windows.Forms.GroupBox
+    Friend WithEvents txtPITLIGHT_POS_X As System.Windows.Forms.TextBox
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents txtPITLIGHT_POS_Y As System.Windows.Forms.TextBox
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents txtPITLIGHT_WIDTH As System.Windows.Forms.TextBox
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents txtPITLIGHT_HEIGHT As System.Windows.Forms.TextBox
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Group_FONTSPEED As System.Windows.Forms.GroupBox
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents txtFONTSPEED_FONTCOLOR As System.Windows.Forms.TextBox
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+End Class

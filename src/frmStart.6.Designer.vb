@@ -1,0 +1,61 @@
+Partial Class frmStart
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label95 As System.Windows.Forms.Label
+    Friend WithEvents txtFONTPOSITION_POS_Y As System.Windows.Forms.TextBox
+    Friend WithEvents Label96 As System.Windows.Forms.Label
+    Friend WithEvents txtFONTPOSITION_SCALE As System.Windows.Forms.TextBox
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+    Friend WithEvents txtFONTPOSITION_FONTNAME As System.Windows.Forms.TextBox
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents Group_LAP As System.Windows.Forms.GroupBox
+    Friend WithEvents Label99 As System.Windows.Forms.Label
+    Friend WithEvents txtFONTLAP_FONTCOLOR As System.Windows.Forms.TextBox
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents txtFONTLAP_FONTSIZE As System.Windows.Forms.TextBox
+    Friend WithEvents txtFONTLAP_POS_X As System.Windows.Forms.TextBox
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents txtFONTLAP_POS_Y As System.Windows.Forms.TextBox
+    Friend WithEvents Label102 As System.Windows.Forms.Label
+    Friend WithEvents txtFONTLAP_SCALE As System.Windows.Forms.TextBox
+    Friend WithEvents Label103 As System.Windows.Forms.Label
+    Friend WithEvents txtFONTLAP_FONTNAME As System.Windows.Forms.TextBox
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
+    Friend WithEvents Group_LAPTIME As System.Windows.Forms.GroupBox
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents txtFONTLAPTIME_FONTCOLOR As System.Windows.Forms.TextBox
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents txtFONTLAPTIME_FONTSIZE As System.Windows.Forms.TextBox
+    Friend WithEvents txtFONTLAPTIME_POS_X As System.Windows.Forms.TextBox
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents txtFONTLAPTIME_POS_Y As System.Windows.Forms.TextBox
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents txtFONTLAPTIME_SCALE As System.Windows.Forms.TextBox
+    Friend WithEvents Label115 As System.Windows.Forms.Label
+    Friend WithEvents txtFONTLAPTIME_FONTNAME As System.Windows.Forms.TextBox
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents Group_SPLITTIME As System.Windows.Forms.GroupBox
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents txtFONTSPLIT_FONTCOLOR As System.Windows.Forms.TextBox
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents txtFONTSPLIT_FONTSIZE As System.Windows.Forms.TextBox
+    Friend WithEvents txtFONTSPLIT_POS_X_1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents txtFONTSPLIT_POS_Y_1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents txtFONTSPLIT_SCALE As System.Windows.Forms.TextBox
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents txtFONTSPLIT_FONTNAME As System.Windows.Forms.TextBox
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents txtFONTSPLIT_POS_X_3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtFONTSPLIT_POS_Y_3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents txtFONTSPLIT_POS_X_2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtFONTSPLIT_POS_Y_2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents cmdSpeichern As System.Windows.Forms.Button
+
+End Class
