@@ -150,69 +150,142 @@ Partial Public Class frmStart
             Case "XF GTI"
                 ' Load throws if the image file is missing from the Grafik folder under the
                 ' program directory.
-                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_xf_gti.gif")
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "/Grafik/content_xf_gti.gif")
                 ' Each folder name is "Gauges" plus a three-character car code; for example, "XR
                 ' GT Turbo" gives "GaugesXRT".
                 GaugesFolder = "GaugesXFG"
             Case "XR GT"
-                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_xr_gt.gif")
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "/Grafik/content_xr_gt.gif")
                 GaugesFolder = "GaugesXRG"
             Case "XR GT Turbo"
-                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_xr_gt_turbo.gif")
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "/Grafik/content_xr_gt_turbo.gif")
                 GaugesFolder = "GaugesXRT"
             Case "RB4 GT"
-                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_rb4_gt.gif")
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "/Grafik/content_rb4_gt.gif")
                 GaugesFolder = "GaugesRB4"
             Case "FXO Turbo"
-                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_fxo_turbo.gif")
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "/Grafik/content_fxo_turbo.gif")
                 GaugesFolder = "GaugesFXO"
             Case "LX4"
-                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_lx4.gif")
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "/Grafik/content_lx4.gif")
                 GaugesFolder = "GaugesLX4"
             Case "LX6"
-                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_lx6.gif")
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "/Grafik/content_lx6.gif")
                 GaugesFolder = "GaugesLX6"
             Case "MRT5"
-                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_mrt5.gif")
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "/Grafik/content_mrt5.gif")
                 GaugesFolder = "GaugesMRT"
             Case "UF 1000"
-                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_uf1000.gif")
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "/Grafik/content_uf1000.gif")
                 GaugesFolder = "GaugesUF1"
             Case "Raceabout"
-                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_raceabout.gif")
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "/Grafik/content_raceabout.gif")
                 GaugesFolder = "GaugesRAC"
             Case "FZ50"
-                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_fz50.gif")
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "/Grafik/content_fz50.gif")
                 GaugesFolder = "GaugesFZ5"
             Case "UF GTR"
-                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_uf_gtr.gif")
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "/Grafik/content_uf_gtr.gif")
                 GaugesFolder = "GaugesUFR"
             Case "XF GTR"
-                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_xf_gtr.gif")
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "/Grafik/content_xf_gtr.gif")
                 GaugesFolder = "GaugesXFR"
             Case "XR GTR"
-                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_xr_gtr.gif")
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "/Grafik/content_xr_gtr.gif")
                 GaugesFolder = "GaugesXRR"
             Case "FXO GTR"
-                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_fxo_gtr.gif")
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "/Grafik/content_fxo_gtr.gif")
                 GaugesFolder = "GaugesFXR"
             Case "FZ50 GTR"
-                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_fz50_gtr.gif")
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "/Grafik/content_fz50_gtr.gif")
                 GaugesFolder = "GaugesFZR"
             Case "Formula XR"
-                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_f_xr.gif")
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "/Grafik/content_f_xr.gif")
                 GaugesFolder = "GaugesFOX"
             Case "Formula V8"
-                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_f_v8.gif")
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "/Grafik/content_f_v8.gif")
                 GaugesFolder = "GaugesFO8"
             Case "BMW Sauber"
-                PictureBox1.Load((My.Application.Info.DirectoryPath) & "\Grafik\content_bf1.gif")
+                PictureBox1.Load((My.Application.Info.DirectoryPath) & "/Grafik/content_bf1.gif")
                 GaugesFolder = "GaugesBF1"
         End Select
 
         ' This runs after GaugesFolder has been assigned for the chosen car, and also when no Case
         ' matched.
         INILesen()
+    End Sub
+
+#End Region
+
+#Region "Render"
+
+    Private bolRunning As Boolean
+    Private bolClosing As Boolean
+
+    ''' <summary>
+    ''' Draws the gauge of the selected tab into PictureBox2 until Stop Render or the closing window
+    ''' ends the loop: the face from SECTION_Gauge.png, and over it the needle from
+    ''' SECTION_Needle.png turned about the box's centre by the scroll bar's angle.
+    ''' </summary>
+    Private Sub Start()
+        Dim presentParams As New PresentParameters
+        Dim dxDevice As Device
+        Dim texGauge As Texture
+        Dim texNeedle As Texture
+        Dim dxSprite As Sprite
+        Dim strGauge As String
+        Dim sizBox As SizeF
+        Dim pntCenter As PointF
+
+        bolRunning = True
+        presentParams.Windowed = True
+        presentParams.SwapEffect = SwapEffect.Discard
+        dxDevice = New Device(0, DeviceType.Hardware, PictureBox2, CreateFlags.SoftwareVertexProcessing, presentParams)
+
+        ' The textures lie in the car's gauge folder, beside its gauges.ini, named after the
+        ' gauge's section: SPEED, RPM, FUEL or TURBO.
+        strGauge = txtLFSDir.Text + "\Gauges\" + GaugesFolder + "\" + UCase(TabControl1.SelectedTab.Text)
+        texGauge = TextureLoader.FromFile(dxDevice, strGauge + "_Gauge.png")
+        texNeedle = TextureLoader.FromFile(dxDevice, strGauge + "_Needle.png")
+        dxSprite = New Sprite(dxDevice)
+        sizBox = New SizeF(PictureBox2.ClientSize.Width, PictureBox2.ClientSize.Height)
+        pntCenter = New PointF(sizBox.Width / 2, sizBox.Height / 2)
+
+        ' DoEvents lets the window run: the scroll bar moves, and Stop Render or closing the window
+        ' clears bolRunning.
+        Do While bolRunning
+            dxDevice.Clear(ClearFlags.Target, Color.Black, 1.0F, 0)
+            dxDevice.BeginScene()
+            dxSprite.Begin(SpriteFlags.AlphaBlend)
+            dxSprite.Draw2D(texGauge, Rectangle.Empty, sizBox, pntCenter, 0, pntCenter, Color.White)
+            ' The scroll bar counts hundredths of a degree. A positive angle turns the needle
+            ' counter-clockwise, while the sprite turns clockwise, hence the minus.
+            dxSprite.Draw2D(texNeedle, Rectangle.Empty, sizBox, pntCenter, -scroll.Value / 100 * Math.PI / 180, pntCenter, Color.White)
+            dxSprite.End()
+            dxDevice.EndScene()
+            dxDevice.Present()
+            Windows.Forms.Application.DoEvents()
+        Loop
+
+        dxSprite.Dispose()
+        texNeedle.Dispose()
+        texGauge.Dispose()
+        dxDevice.Dispose()
+        ' Posted now, the close runs once the Start Render handler, which still reads the tabs,
+        ' has returned.
+        If bolClosing Then BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf Close))
+    End Sub
+
+    ''' <summary>
+    ''' Closing the window during a preview first ends the render loop, and Start closes the window
+    ''' again when it has finished.
+    ''' </summary>
+    Private Sub frmStart_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If bolRunning Then
+            e.Cancel = True
+            bolRunning = False
+            bolClosing = True
+        End If
     End Sub
 
 #End Region
