@@ -237,7 +237,6 @@ Partial Public Class frmStart
         Dim sizBox As SizeF
         Dim pntCenter As PointF
 
-        bolRunning = True
         presentParams.Windowed = True
         presentParams.SwapEffect = SwapEffect.Discard
         dxDevice = New Device(0, DeviceType.Hardware, PictureBox2, CreateFlags.SoftwareVertexProcessing, presentParams)
@@ -251,6 +250,8 @@ Partial Public Class frmStart
         sizBox = New SizeF(PictureBox2.ClientSize.Width, PictureBox2.ClientSize.Height)
         pntCenter = New PointF(sizBox.Width / 2, sizBox.Height / 2)
 
+        ' Set only now, so that a missing texture leaves no preview marked as running.
+        bolRunning = True
         ' DoEvents lets the window run: the scroll bar moves, and Stop Render or closing the window
         ' clears bolRunning.
         Do While bolRunning
