@@ -21,10 +21,10 @@ Public Class IniReader
     End Function
 
     Public Function ReadInteger(ByVal section As String, ByVal key As String, ByVal defaultValue As Integer) As Integer
-        Dim lines As String() = ReadLines()
+        Dim strValue As String = ReadString(section, key, Nothing)
 
-        If FindKey(lines, section, key) < 0 Then Return defaultValue
-        Return CInt(Fix(Val(ReadString(section, key, ""))))
+        If strValue Is Nothing Then Return defaultValue
+        Return CInt(Fix(Val(strValue)))
     End Function
 
     ''' <summary>
@@ -33,13 +33,13 @@ Public Class IniReader
     ''' </summary>
     Public Sub Write(ByVal section As String, ByVal key As String, ByVal value As String)
         Dim lines As New List(Of String)(ReadLines())
-        Dim i As Integer = FindKey(lines.ToArray(), section, key)
+        Dim i As Integer = FindKey(lines, section, key)
         Dim strLine As String = key & "=" & value
 
         If i >= 0 Then
             lines(i) = strLine
         Else
-            i = FindSection(lines.ToArray(), section)
+            i = FindSection(lines, section)
             If i < 0 Then
                 lines.Add("[" & section & "]")
                 lines.Add(strLine)
@@ -65,18 +65,18 @@ Public Class IniReader
         Return line.Trim().StartsWith("[")
     End Function
 
-    Private Shared Function FindSection(ByVal lines As String(), ByVal section As String) As Integer
-        For i As Integer = 0 To lines.Length - 1
+    Private Shared Function FindSection(ByVal lines As IList(Of String), ByVal section As String) As Integer
+        For i As Integer = 0 To lines.Count - 1
             If String.Equals(lines(i).Trim(), "[" & section & "]", StringComparison.OrdinalIgnoreCase) Then Return i
         Next
         Return -1
     End Function
 
-    Private Shared Function FindKey(ByVal lines As String(), ByVal section As String, ByVal key As String) As Integer
+    Private Shared Function FindKey(ByVal lines As IList(Of String), ByVal section As String, ByVal key As String) As Integer
         Dim i As Integer = FindSection(lines, section)
 
         If i < 0 Then Return -1
-        For i = i + 1 To lines.Length - 1
+        For i = i + 1 To lines.Count - 1
             If IsSection(lines(i)) Then Exit For
             If lines(i).Contains("=") AndAlso String.Equals(lines(i).Substring(0, lines(i).IndexOf("="c)).Trim(), key, StringComparison.OrdinalIgnoreCase) Then Return i
         Next
