@@ -20,7 +20,8 @@ Partial Public Class frmStart
 
         Dim IniFile As IniReader
 
-        Folder1.ShowDialog()
+        ' Cancel keeps the folder already shown.
+        If Folder1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         txtLFSDir.Text = Folder1.SelectedPath.ToString
         ' Configurator.ini is found in the program's own directory, not the current working
         ' directory; Form1_Load reads the same file.

@@ -141,11 +141,13 @@ Partial Public Class frmStart
     Private Sub cmdSetMin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSetMin.Click
         Dim dblVal As Double
 
+        ' An empty or non-numeric degree box sets nothing; letters bring TextKontrolle's prompt.
+        If TextKontrolle(txtDegree.Text) = "" Then Exit Sub
+
         ' Tabs are matched by caption, case-sensitively; on any other tab nothing is written.
         Select Case TabControl1.SelectedTab.Text
             Case "Speed"
-                ' The text must hold a number here; the implicit conversion reads it with the
-                ' current culture.
+                ' The implicit conversion reads the number with the current culture.
                 dblVal = txtDegree.Text
                 ' A negative angle becomes its positive equivalent, so a minimum is never
                 ' negative: -45.5 gives 180 + 134.5 = 314.5.
@@ -171,11 +173,13 @@ Partial Public Class frmStart
     Private Sub cmdSetMax_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSetMax.Click
         Dim dblVal As Double
 
+        ' An empty or non-numeric degree box sets nothing; letters bring TextKontrolle's prompt.
+        If TextKontrolle(txtDegree.Text) = "" Then Exit Sub
+
         ' Tabs are matched by caption, case-sensitively; on any other tab nothing is written.
         Select Case TabControl1.SelectedTab.Text
             Case "Speed"
-                ' The text must hold a number here; the implicit conversion reads it with the
-                ' current culture.
+                ' The implicit conversion reads the number with the current culture.
                 dblVal = txtDegree.Text
                 ' A positive angle becomes its negative equivalent, so a maximum is never
                 ' positive: 30 gives -180 - 150 = -330.

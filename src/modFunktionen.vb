@@ -66,10 +66,9 @@ Module modFunktionen
                 AngelIstDa = True
             End If
             .txtSPEED_MAX_ANGLE.Text = INI.ReadString("SPEED", "max_angel", CInt(0))
-            ' This check sets AngelIstDa again. After loading, the flag reflects only the max
-            ' angle lookup, whatever the min angle lookup found.
+            ' A nonzero max_angel also sets AngelIstDa; a 0 there keeps what the min angle lookup
+            ' found, so a nonzero value under either angel key keeps that spelling on saving.
             If CDbl(.txtSPEED_MAX_ANGLE.Text) = 0 Then
-                AngelIstDa = False
                 .txtSPEED_MAX_ANGLE.Text = INI.ReadString("SPEED", "max_angle", CInt(0))
             Else
                 AngelIstDa = True
@@ -344,8 +343,8 @@ Module modFunktionen
             INI.Write("SPEED", "min_value", .txtSPEED_MIN_VALUE.Text)
             INI.Write("SPEED", "max_value", .txtSPEED_MAX_VALUE.Text)
             ' Both SPEED angles are written under the one spelling chosen by AngelIstDa. A file
-            ' loaded through the max_angel key is saved with min_angel and max_angel; otherwise
-            ' min_angle and max_angle are used.
+            ' loaded through the min_angel or max_angel key is saved with min_angel and max_angel;
+            ' otherwise min_angle and max_angle are used.
             If (AngelIstDa = True) Then
                 INI.Write("SPEED", "min_angel", .txtSPEED_MIN_ANGLE.Text)
             Else

@@ -72,6 +72,14 @@ Public Class FormTests
                 Assert.True(.chkTurboGauge.Checked)
                 Assert.Equal(4, .cmbRPM_DIRECTION.SelectedIndex)
                 Assert.Equal("Tahoma", .txtFONTGEAR_FONTNAME.Text)
+
+                ' A max_angel of 0 falls back to max_angle, and the min angle stays under min_angel.
+                ini.Write("SPEED", "max_angel", "0")
+                INILesen()
+                .txtSPEED_MIN_ANGLE.Text = "220"
+                .cmdSpeichern.PerformClick()
+                INILesen()
+                Assert.Equal("220", .txtSPEED_MIN_ANGLE.Text)
             End With
         End Using
     End Sub
@@ -94,6 +102,13 @@ Public Class FormTests
                 Assert.Equal(" 314.5", .txtSPEED_MIN_ANGLE.Text)
                 .txtDegree.Text = "30"
                 .cmdSetMax.PerformClick()
+                Assert.Equal("-330", .txtSPEED_MAX_ANGLE.Text)
+
+                ' An empty degree box sets nothing.
+                .txtDegree.Text = ""
+                .cmdSetMin.PerformClick()
+                .cmdSetMax.PerformClick()
+                Assert.Equal(" 314.5", .txtSPEED_MIN_ANGLE.Text)
                 Assert.Equal("-330", .txtSPEED_MAX_ANGLE.Text)
 
                 .TabControl1.SelectedTab = .TabPage9
