@@ -46,7 +46,7 @@ Partial Public Class frmStart
         If Color1.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' This builds the same A, R, G, B string as the other colour buttons. Keep all nine in
             ' step when the format changes.
-            txtFONTSPEED_FONTCOLOR.Text = Dec2Hex(Color1.Color.A).ToString & Dec2Hex(Color1.Color.R).ToString & Dec2Hex(Color1.Color.G).ToString & Dec2Hex(Color1.Color.B).ToString
+            txtFONTSPEED_FONTCOLOR.Text = Dec2Hex(Color1.Color.A) & Dec2Hex(Color1.Color.R) & Dec2Hex(Color1.Color.G) & Dec2Hex(Color1.Color.B)
         End If
 
     End Sub

@@ -22,7 +22,7 @@ Partial Public Class frmStart
 
         ' Cancel keeps the folder already shown.
         If Folder1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
-        txtLFSDir.Text = Folder1.SelectedPath.ToString
+        txtLFSDir.Text = Folder1.SelectedPath
         ' Configurator.ini is found in the program's own directory, not the current working
         ' directory; Form1_Load reads the same file.
         IniFile = New IniReader(My.Application.Info.DirectoryPath & "\Configurator.ini")
@@ -131,7 +131,7 @@ Partial Public Class frmStart
         ' the next start.
         If txtLFSDir.Text = "" Then
             Folder1.ShowDialog()
-            txtLFSDir.Text = Folder1.SelectedPath.ToString
+            txtLFSDir.Text = Folder1.SelectedPath
             If txtLFSDir.Text <> "" Then
                 IniFile.Write("Global", "LFS_PATH", txtLFSDir.Text)
             End If
