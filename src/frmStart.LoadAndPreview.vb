@@ -1,8 +1,5 @@
-Imports vb = Microsoft.VisualBasic
 Imports Microsoft.DirectX
 Imports Microsoft.DirectX.Direct3D
-Imports System.Security.Cryptography
-Imports System.Drawing.Imaging
 
 Partial Public Class frmStart
     Inherits System.Windows.Forms.Form

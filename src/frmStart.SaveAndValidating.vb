@@ -1,5 +1,3 @@
-Imports Microsoft.DirectX.Direct3D
-
 Partial Public Class frmStart
     Inherits System.Windows.Forms.Form
 
