@@ -21,7 +21,7 @@ Partial Public Class frmStart
         If Folder1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         txtLFSDir.Text = Folder1.SelectedPath
         ' Configurator.ini is found in the program's own directory, not the current working
-        ' directory; Form1_Load reads the same file.
+        ' directory; frmStart_Load reads the same file.
         IniFile = New IniReader(My.Application.Info.DirectoryPath & "\Configurator.ini")
 
         ' An empty path is not written, so the LFS_PATH already stored is kept.
@@ -36,7 +36,7 @@ Partial Public Class frmStart
     ''' Configurator.ini and asks for one if none is stored. The five direction lists hold the same
     ''' nine entries in the same order.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmStart_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim IniFile As IniReader
 
         ' These names are the keys of the Select Case in cmbCar_SelectedIndexChanged, so renaming
@@ -142,7 +142,7 @@ Partial Public Class frmStart
     ''' </summary>
     Private Sub cmbCar_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbCar.SelectedIndexChanged
         ' The match is on the displayed text, so each Case label must equal the string added to
-        ' cmbCar in Form1_Load exactly. A name with no matching Case leaves PictureBox1 and
+        ' cmbCar in frmStart_Load exactly. A name with no matching Case leaves PictureBox1 and
         ' GaugesFolder as they were, and INILesen still runs.
         Select Case cmbCar.Text
             Case "XF GTI"
